@@ -117,4 +117,33 @@ Partial Public Class CoreSettingsMinimal
 
     End Sub
 
+    ''' <summary>
+    ''' One dock button per window, as the System Log has; it is added on load and removed on closing.
+    ''' </summary>
+    Private Sub CoreSettingsMinimal_Load(sender As Object, e As EventArgs) Handles Me.Load
+        produinfo.Text = f1dock.appname & f1dock.appver
+        branchversion.Text = f1dock.apptyp & " (" & f1dock.appcodename & ")"
+        ' Sets the button's text to the section the window opens on.
+        switchSetTab("Main Menu")
+        Try
+            With alas
+                .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+                .Image = My.Resources.coreguiicon
+                .ImageScaling = ToolStripItemImageScaling.None
+            End With
+            AddHandler alas.Click, AddressOf alas_click
+            f1dock.ToolStrip2.Items.Add(alas)
+        Catch ex As Exception
+            cs("Error mounting to f1. " + ex.Message.ToString)
+        End Try
+    End Sub
+
+    Private Sub CoreSettingsMinimal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            f1dock.ToolStrip2.Items.Remove(alas)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
 End Class

@@ -232,4 +232,94 @@ Partial Public Class CoreSettingsMinimal
     Private Sub Button63_Click(sender As Object, e As EventArgs)
         Me.Close()
     End Sub
+
+    '"Button8_Click" runs the dock's own network check and shows how far the connection reaches.
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        f1dock.checknetcon()
+        icon_ypc.BackColor = Color.LimeGreen
+        Select Case f1dock.netstat
+            Case "Connected"
+                connectionstatus.Text = "Connected to the Internet"
+                icon_network.BackColor = Color.LimeGreen
+                icon_internet.BackColor = Color.LimeGreen
+            Case "Local"
+                connectionstatus.Text = "Connected, No Internet"
+                icon_network.BackColor = Color.LimeGreen
+                icon_internet.BackColor = Color.Crimson
+            Case Else
+                connectionstatus.Text = "Not connected"
+                icon_network.BackColor = Color.Crimson
+                icon_internet.BackColor = Color.Crimson
+        End Select
+    End Sub
+
+    '"Button16_Click" is Get Specs; the specifications are cached under the base directory.
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        Try
+            Dim os As String = My.Computer.Info.OSFullName
+            PCSpecs.Text = "Computer Name: " & My.Computer.Name & Environment.NewLine &
+                "Operating System: " & os & Environment.NewLine &
+                "Version: " & My.Computer.Info.OSVersion & Environment.NewLine &
+                "Processors: " & Environment.ProcessorCount & Environment.NewLine &
+                "Physical Memory: " & My.Computer.Info.TotalPhysicalMemory \ 1048576 & " MB" & Environment.NewLine &
+                "Primary Screen: " & My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
+            Label14.Text = os
+            pctype.Text = If(os.Contains("Server"), "Server", If(os.Contains("Workstation"), "Workstation", "PC"))
+        Catch ex As Exception
+            cs("[PCSpecs] Unable to read the specifications: " & ex.Message.ToString)
+            Label32.Visible = True
+            Exit Sub
+        End Try
+        Try
+            My.Computer.FileSystem.WriteAllText(f1dock.basedir & "specs.txt", PCSpecs.Text, False)
+            cachewarning.Visible = False
+        Catch ex As Exception
+            cs("[PCSpecs] Failed to cache specifications: " & ex.Message.ToString)
+            cachewarning.Visible = True
+        End Try
+    End Sub
+
+    Private Sub Label32_Click(sender As Object, e As EventArgs) Handles Label32.Click
+        MsgBox("WINE does not provide every part of Windows that PC Specs reads, so the specifications may fail or be incomplete.", MsgBoxStyle.Information, "PC Specs under WINE")
+    End Sub
+
+    '"Button45_Click" is Scan Disk Info: one row per ready drive.
+    Private Sub Button45_Click(sender As Object, e As EventArgs) Handles Button45.Click
+        driview.Rows.Clear()
+        Dim n As Integer = 0
+        For Each d As IO.DriveInfo In IO.DriveInfo.GetDrives()
+            If d.IsReady Then
+                driview.Rows.Add(n, d.Name, d.VolumeLabel, Format(d.AvailableFreeSpace / 1073741824, "0.00") & " GB", Format(d.TotalSize / 1073741824, "0.00") & " GB", d.DriveType.ToString)
+                n += 1
+            End If
+        Next
+    End Sub
+
+    Sub startTool(program As String)
+        Try
+            Process.Start(program)
+        Catch ex As Exception
+            cs("Unable to start " & program & ": " & ex.Message.ToString)
+        End Try
+    End Sub
+
+    Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
+        startTool("diskpart")
+    End Sub
+
+    Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
+        startTool("diskmgmt.msc")
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        startTool("sconfig")
+    End Sub
+
+    Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
+        startTool("ms-settings:windowsupdate")
+    End Sub
+
+    Private Sub Button40_Click(sender As Object, e As EventArgs) Handles Button40.Click
+        MD5_This.Show()
+    End Sub
 End Class

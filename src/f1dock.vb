@@ -30,7 +30,8 @@ Public Class f1dock
     Public resourcepacklocation As String = "C:\cgui\"
     Dim CGUIUPDDOCKICON As New ToolStripButton
     Public IsSOWARNenabled As Boolean = False
-    Dim batsync As Windows.Forms.PowerStatus = SystemInformation.PowerStatus ' psu
+    Public netstat As String
+    Dim batsync As Windows.Forms.PowerStatus ' psu
     Dim batIsCharging As Boolean = False 'expected
     Dim batstat As Integer = 100 'expected battery status
     Dim mtthreadcs As New ToolStripButton 'EXPECTED button :p
@@ -65,6 +66,7 @@ Public Class f1dock
     ''' </summary>
     Private Sub batman_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles batman.Tick
         Try
+            batsync = SystemInformation.PowerStatus
             ' BatteryLifePercent is a fraction from 0 to 1. For example, 0.87 * 100 stores 87,
             ' which selects the bat70 icon.
             batstat = batsync.BatteryLifePercent * 100

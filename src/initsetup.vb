@@ -72,7 +72,7 @@ Public Class initsetup
     End Sub
 
     Public Sub startSetup()
-        Setup1.Show()
+        reinit.Show()
         Me.Close()
     End Sub
 End Class

@@ -94,7 +94,9 @@ Public Class reinit
     End Sub
 
     Private Sub reinit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Setting Location here overrides the CenterScreen start position set in the designer.
+        ' Setting Location here overrides the CenterScreen start position set in the designer; Manual
+        ' keeps it where the start position is applied only after Load, as Mono does.
+        Me.StartPosition = FormStartPosition.Manual
         Me.Location = initsetup.Location
         fin.Start()
     End Sub
