@@ -239,11 +239,11 @@ Partial Public Class CoreSettingsMinimal
         icon_ypc.BackColor = Color.LimeGreen
         Select Case f1dock.netstat
             Case "Connected"
-                connectionstatus.Text = "Connected to the Internet"
+                connectionstatus.Text = "Connected"
                 icon_network.BackColor = Color.LimeGreen
                 icon_internet.BackColor = Color.LimeGreen
             Case "Local"
-                connectionstatus.Text = "Connected, No Internet"
+                connectionstatus.Text = "No Internet"
                 icon_network.BackColor = Color.LimeGreen
                 icon_internet.BackColor = Color.Crimson
             Case Else

@@ -89,7 +89,7 @@ Public Class SettingsTests
                 Assert.Equal(Color.LimeGreen, s.icon_ypc.BackColor)
                 Assert.Equal(If(stat = "Not Connected", Color.Crimson, Color.LimeGreen), s.icon_network.BackColor)
                 Assert.Equal(If(stat = "Connected", Color.LimeGreen, Color.Crimson), s.icon_internet.BackColor)
-                Assert.Equal(If(stat = "Connected", "Connected to the Internet", If(stat = "Local", "Connected, No Internet", "Not connected")), s.connectionstatus.Text)
+                Assert.Equal(If(stat = "Connected", "Connected", If(stat = "Local", "No Internet", "Not connected")), s.connectionstatus.Text)
                 s.Close()
             End Sub)
     End Sub
@@ -164,7 +164,7 @@ Public Class SettingsTests
                 Dim before = LogText.Length
                 s.Button35.PerformClick()
                 Assert.DoesNotContain("Checking RW Install now.", LogText.Substring(before))
-                ' Mono's Process.Start finds no program by a name with backslashes: there the label says so.
+                ' Mono's Process.Start looks for it at /cgui/programs/...; where nothing is there the label says so.
                 Assert.True(s.Label25.Text = "RWEverything is starting now..." OrElse s.Label25.Text.StartsWith("Unable to start RWEverything: "), s.Label25.Text)
                 ' Where it is not installed it is downloaded, which fails here and is logged.
                 File.Delete(rw)
