@@ -203,15 +203,11 @@ Partial Public Class CoreSettingsMinimal
             My.Computer.Network.DownloadFile("https://rweverything.com/downloads/RwPortableV1.7.zip", "C:\cgui\programs\rweverything\rw.zip")
             miniICEngine.log("Creating installation script...")
             My.Computer.FileSystem.WriteAllText("c:\cgui\programs\rweverything\rwinst.ps1", Environment.NewLine +
-                                                "set-executionpolicy -ExecutionPolicy Unrestricted" + Environment.NewLine +
+                                                "set-executionpolicy -ExecutionPolicy Unrestricted -Scope Process" + Environment.NewLine +
                                                 "expand-archive C:\cgui\programs\rweverything\rw.zip C:\cgui\programs\rweverything\rw\" + Environment.NewLine +
                                                 "start-process C:\cgui\programs\rweverything\rw\win32\portable\rw.exe", False)
             miniICEngine.log("Starting script now...")
-            Process.Start("cmd", "/k powershell Set-ExecutionPolicy -ExecutionPolicy Unrestricted")
-            Threading.Thread.Sleep(1200)
-
-
-            Process.Start("powershell", "C:\cgui\programs\rweverything\rwinst.ps1")
+            Process.Start("powershell", "-ExecutionPolicy Unrestricted -File C:\cgui\programs\rweverything\rwinst.ps1")
         Catch ex As Exception
             miniICEngine.log("Failed to install RWEveryhing: Error: " + ex.Message.ToString)
         End Try

@@ -82,7 +82,7 @@ Public Class f1dock
                         If batstat < 60 Then
                             batmon.Image = My.Resources.bathalf
                         Else
-                            If batstat < 99 Then
+                            If batstat < 100 Then
                                 batmon.Image = My.Resources.bat70
                             End If
                         End If
@@ -125,9 +125,15 @@ Public Class f1dock
         Try
             If My.Computer.Network.IsAvailable = True Then
 
-                ' This ping blocks the UI thread until it returns. Any exception is swallowed,
-                ' which leaves the label, icon and netstat unchanged.
-                If My.Computer.Network.Ping("www.google.com") = True Then
+                ' This ping blocks the UI thread until it returns. A host that can't be resolved or
+                ' reached counts as no internet; any other exception is swallowed, which leaves the
+                ' label, icon and netstat unchanged.
+                Dim online As Boolean = False
+                Try
+                    online = My.Computer.Network.Ping("www.google.com")
+                Catch ex As Exception When TypeOf ex Is Net.Sockets.SocketException OrElse TypeOf ex.InnerException Is Net.Sockets.SocketException
+                End Try
+                If online = True Then
                     curnet.Text = "Internet"
                     curnet.Image = My.Resources.GoodNetworkConnection1
                     netstat = "Connected"

@@ -18,7 +18,8 @@ Public Class reinit
         Dim base As String = "Software\CoreGUI\"
         Dim keys() As String = {"aps", "autostart", "events", "inf", "inst", "programs", "programs\AutomaticUpdates", "programs\bstrap", "programs\coresettings", "programs\f1", "programs\fmgrv2", "programs\OnlineUpdates", "programs\sowarn", "programs\tasklistz", "wallpapers"}
         For i = 0 To keys.Length - 1
-            If My.Computer.Registry.CurrentUser.OpenSubKey(base & keys(i)) Is Nothing Then
+            Dim key = My.Computer.Registry.CurrentUser.OpenSubKey(base & keys(i))
+            If key Is Nothing Then
                 miniICEngine.log("reinit: Non-existant key: " & keys(i))
                 If miniICEngine.createConfigKey(base & keys(i)) = True Then
                     miniICEngine.log("reinit: key creation success: " & keys(i))
@@ -28,6 +29,7 @@ Public Class reinit
                 ' Only missing keys advance the bar: 15 keys at 6 each reach at most 90.
                 ProgressBar1.Increment(6)
             Else
+                key.Close()
                 miniICEngine.log("reinit: key success: " & keys(i))
             End If
         Next

@@ -49,12 +49,20 @@ Public Class DockTests
                 dock.curnet.Text = "unchecked"
                 dock.netstat = "unchecked"
                 dock.checknetcon()
-                ' A failed ping leaves both as they were.
+                ' A ping that fails otherwise than on the host leaves both as they were.
                 Dim expected = New Dictionary(Of String, String) From {
                     {"Connected", "Internet"}, {"Local", "Connected, No Internet"},
                     {"Not Connected", "Not Connected"}, {"unchecked", "unchecked"}}
                 Assert.True(expected.ContainsKey(dock.netstat), dock.netstat)
                 Assert.Equal(expected(dock.netstat), dock.curnet.Text)
+                ' An adapter that is up with a host that can't be resolved is no internet.
+                Dim resolves = True
+                Try
+                    Net.Dns.GetHostAddresses("www.google.com")
+                Catch ex As Net.Sockets.SocketException
+                    resolves = False
+                End Try
+                If Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() AndAlso Not resolves Then Assert.Equal("Local", dock.netstat)
             End Sub)
     End Sub
 
