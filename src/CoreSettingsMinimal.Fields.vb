@@ -1,8 +1,6 @@
 Partial Public Class CoreSettingsMinimal
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Public UnsignedAppCrashTag As String = "F1 runtime Application"
     Public unsignedAppCrashLog As String = "An error occurred but the exception was not received."
     Public secmate As Integer = 0
