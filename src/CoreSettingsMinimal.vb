@@ -46,7 +46,7 @@ Partial Public Class CoreSettingsMinimal
     ''' Runs every time the display tab is entered, so the screen and adapter details are read again
     ''' on each visit.
     ''' </summary>
-    Private Sub TabPage2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabDisplay.Enter
+    Private Sub TabDisplay_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabDisplay.Enter
 
         Dim cl As String = "[CoreSettings] [DisplaySettings] "
         log(cl & "DisplaySettings is starting. Please wait while gathering information...")

@@ -13,7 +13,7 @@ Public Class OngoingThing
         End If
     End Sub
 
-    Private Sub fmgrv2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub OngoingThing_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Removal errors are ignored so closing is never blocked.
             f1dock.ToolStrip2.Items.Remove(alas)

@@ -37,10 +37,10 @@ Public Class f1dock
     Dim mtthreadcs As New ToolStripButton 'EXPECTED button :p
     Dim usew8men As Boolean = False
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Dim designchanged As DialogResult = MsgBox("Are you sure you want to quite CoreGUI Installation Environment?", MsgBoxStyle.YesNoCancel, "Quit CoreGUI")
+        Dim answer As DialogResult = MsgBox("Are you sure you want to quite CoreGUI Installation Environment?", MsgBoxStyle.YesNoCancel, "Quit CoreGUI")
         ' Only Yes quits, and End ends the process at once. No and Cancel both bring the bar back
         ' to the front.
-        If designchanged = DialogResult.Yes Then
+        If answer = DialogResult.Yes Then
             End
         Else
             Me.BringToFront()
@@ -156,10 +156,10 @@ Public Class f1dock
     End Sub
 
     Private Sub resChecker_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resChecker.Tick
-        Dim aresx As String = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
+        Dim screenres As String = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
         ' curscreenres starts as Nothing, so the first tick always lays out the bar. Later ticks
         ' only redo the layout when the "WxH" string differs.
-        If curscreenres = aresx Then
+        If curscreenres = screenres Then
 
         Else
             curscreenres = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
