@@ -64,13 +64,7 @@ Partial Public Class CoreSettingsMinimal
         ' The header is reset before the loop so repeat visits do not add the adapter names again.
         ' With no adapters, only the header is shown.
         disapt.Text = "Currently installed display adapters"
-        Dim q As String = Nothing
         For Each item As ManagementBaseObject In query.Get()
-            If q = Nothing Then
-                q = item("name").ToString
-            Else
-                q = q & ", " & item("name").ToString
-            End If
             disapt.Text = disapt.Text & Environment.NewLine & item("name").ToString
             log(cl & "Detect GPU...")
         Next

@@ -100,8 +100,6 @@ Public Class f1dock
                 batmon.Text = "Battery: " & batstat & "%" & Environment.NewLine & s & "s left"
 
             End If
-
-            Dim bst = batmon.Text : bst = bst.Replace("Battery: ", Nothing)
         Catch ex As Exception
             errorHandler("f1dock/batman", "An exception was called whilst updating the battery status: " & ex.Message.ToString)
         End Try
