@@ -167,7 +167,7 @@ Public Class f1dock
             Dim scheight As Integer : scheight = My.Computer.Screen.Bounds.Height - 37
             Dim scwidth As Integer : scwidth = My.Computer.Screen.Bounds.Width
             Me.Location = New Point(0, scheight)
-            Me.Size = New Point(scwidth, 40)
+            Me.Size = New Size(scwidth, 40)
             ' Stretches the launcher strip to the full form size so its background covers the
             ' whole bar.
             ToolStrip1.Size = Me.Size

@@ -52,7 +52,7 @@ Public Class initsetup
         my_w = My.Computer.Screen.Bounds.Width
         ProgressBar1.Increment(10)
         f1dock.Location = New Point(0, my_y)
-        f1dock.Size = New Point(my_w, 40)
+        f1dock.Size = New Size(my_w, 40)
         f1dock.ToolStrip1.Size = f1dock.Size
         f1dock.TopMost = True
         f1dock.BringToFront()
@@ -60,8 +60,8 @@ Public Class initsetup
 
         ProgressBar1.Increment(10)
 
-        f1dock.MaximumSize = New Point(f1dock.Size.Width, f1dock.Size.Height)
-        f1dock.TableLayoutPanel1.MaximumSize = New Point(f1dock.Size.Width, 100)
+        f1dock.MaximumSize = New Size(f1dock.Size.Width, f1dock.Size.Height)
+        f1dock.TableLayoutPanel1.MaximumSize = New Size(f1dock.Size.Width, 100)
 
         f1dock.Show()
         ProgressBar1.Increment(10)
