@@ -160,7 +160,7 @@ Public Class f1dock
         If curscreenres = screenres Then
 
         Else
-            curscreenres = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
+            curscreenres = screenres
             log("[" & My.Application.Info.AssemblyName & "] [F1] ")
             ' Puts the bar 37 px above the bottom edge. At 1920x1080 the bar sits at Y = 1043, so
             ' with a height of 40 the last 3 px fall below the screen.
@@ -171,7 +171,7 @@ Public Class f1dock
             ' Stretches the launcher strip to the full form size so its background covers the
             ' whole bar.
             ToolStrip1.Size = Me.Size
-            curscrnres.Text = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
+            curscrnres.Text = screenres
         End If
     End Sub
     Private Sub f1dock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
